@@ -25,20 +25,30 @@ Public Class AplicacionDataSetTests
         Return String.Join(";", rows)
     End Function
 
-    Private Shared Function XmlRoundTrip(Of T)(value As T) As T
-        Dim serializer As New XmlSerializer(GetType(T))
+    Private Shared Function XmlRoundTrip(value As Object) As Object
+        Dim serializer As New XmlSerializer(value.GetType)
         Dim text As New StringWriter
         serializer.Serialize(text, value)
-        Return CType(serializer.Deserialize(New StringReader(text.ToString)), T)
+        Return serializer.Deserialize(New StringReader(text.ToString))
     End Function
 
-    Private Shared Function BinaryRoundTrip(Of T)(value As T) As T
+    Private Shared Function BinaryRoundTrip(value As Object) As Object
         Dim formatter As New BinaryFormatter
         Dim stream As New MemoryStream
         formatter.Serialize(stream, value)
         stream.Position = 0
-        Return CType(formatter.Deserialize(stream), T)
+        Return formatter.Deserialize(stream)
     End Function
+
+    ' The dataset, in both schema modes, and the table come back from the round trip with the same typed rows.
+    Private Shared Sub AssertRoundTripKeepsRows(roundTrip As Func(Of Object, Object), table As AplicacionDataTable)
+        For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
+            Dim ds = Filled()
+            ds.SchemaSerializationMode = mode
+            Assert.Equal(Dump(ds.Aplicacion), Dump(CType(roundTrip(ds), AplicacionDataSet).Aplicacion))
+        Next
+        Assert.Equal(Dump(table), Dump(CType(roundTrip(table), AplicacionDataTable)))
+    End Sub
 
     <Fact>
     Public Sub J1_NewDataSetHoldsTheAplicacionTable()
@@ -125,13 +135,7 @@ Public Class AplicacionDataSetTests
 
     <Fact>
     Public Sub J6_XmlSerializerRoundTripsTheDataSetAndTheTable()
-        For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            Dim ds = Filled()
-            ds.SchemaSerializationMode = mode
-            Assert.Equal(Dump(ds.Aplicacion), Dump(XmlRoundTrip(ds).Aplicacion))
-        Next
-        Dim table = Fill(New AplicacionDataTable)
-        Assert.Equal(Dump(table), Dump(XmlRoundTrip(table)))
+        AssertRoundTripKeepsRows(AddressOf XmlRoundTrip, Fill(New AplicacionDataTable))
         Dim dataSetType = AplicacionDataSet.GetTypedDataSetSchema(New XmlSchemaSet)
         Assert.Equal("http://tempuri.org/AplicacionDataSet.xsd", CType(CType(dataSetType.Particle, XmlSchemaSequence).Items(0), XmlSchemaAny).Namespace)
         Dim tableType = AplicacionDataTable.GetTypedTableSchema(New XmlSchemaSet)
@@ -157,13 +161,7 @@ Public Class AplicacionDataSetTests
 
     <Fact>
     Public Sub J8_BinarySerializationKeepsTheTypedRows()
-        For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            Dim ds = Filled()
-            ds.SchemaSerializationMode = mode
-            Assert.Equal(Dump(ds.Aplicacion), Dump(BinaryRoundTrip(ds).Aplicacion))
-        Next
-        Dim table = Filled().Aplicacion
-        Assert.Equal(Dump(table), Dump(BinaryRoundTrip(table)))
+        AssertRoundTripKeepsRows(AddressOf BinaryRoundTrip, Filled().Aplicacion)
     End Sub
 
     <Fact>
