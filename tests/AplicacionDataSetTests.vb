@@ -51,7 +51,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J1_NewDataSetHoldsTheAplicacionTable()
+    Public Sub NewDataSetHoldsTheAplicacionTable()
         Dim ds As New AplicacionDataSet
         Dim table = ds.Aplicacion
         Assert.Same(ds.Tables("Aplicacion"), table)
@@ -64,7 +64,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J2_RowsAddedBothWaysAreFoundAgain()
+    Public Sub RowsAddedBothWaysAreFoundAgain()
         Dim table = Filled().Aplicacion
         Assert.Equal(2, table.Count)
         Assert.Equal(New Object() {1, 202612, 0, "smtp.local", "info@empresa.test", "1.2.0", 3}, table.FindById(1).ItemArray)
@@ -78,7 +78,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J3_TypedFieldsAreSetReadAndEmptied()
+    Public Sub TypedFieldsAreSetReadAndEmptied()
         Dim row = Filled().Aplicacion.FindById(2)
         row.Id = 8
         row.AuditoriaPeriodo = 202601
@@ -103,7 +103,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J4_RowEventsCarryTheTypedRowAndItsAction()
+    Public Sub RowEventsCarryTheTypedRowAndItsAction()
         Dim table = Filled().Aplicacion
         Dim row = table.FindById(1)
         Dim seen As New List(Of String)
@@ -118,7 +118,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J5_WriteXmlAndReadXmlGiveBackTheTypedRows()
+    Public Sub WriteXmlAndReadXmlGiveBackTheTypedRows()
         Dim ds = Filled()
         For Each mode In {XmlWriteMode.WriteSchema, XmlWriteMode.IgnoreSchema}
             Dim fileName = Path.GetTempFileName
@@ -134,7 +134,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J6_XmlSerializerRoundTripsTheDataSetAndTheTable()
+    Public Sub XmlSerializerRoundTripsTheDataSetAndTheTable()
         AssertRoundTripKeepsRows(AddressOf XmlRoundTrip, Fill(New AplicacionDataTable))
         Dim dataSetType = AplicacionDataSet.GetTypedDataSetSchema(New XmlSchemaSet)
         Assert.Equal("http://tempuri.org/AplicacionDataSet.xsd", CType(CType(dataSetType.Particle, XmlSchemaSequence).Items(0), XmlSchemaAny).Namespace)
@@ -143,7 +143,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J7_CloneAndCopyStayTyped()
+    Public Sub CloneAndCopyStayTyped()
         Dim ds = Filled()
         ds.SchemaSerializationMode = SchemaSerializationMode.ExcludeSchema
         Dim clone = CType(ds.Clone, AplicacionDataSet)
@@ -160,7 +160,7 @@ Public Class AplicacionDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J8_BinarySerializationKeepsTheTypedRows()
+    Public Sub BinarySerializationKeepsTheTypedRows()
         AssertRoundTripKeepsRows(AddressOf BinaryRoundTrip, Filled().Aplicacion)
     End Sub
 
